@@ -2,6 +2,44 @@ Imports System.Data.OleDb
 Imports Winning11.Data
 
 ''' <summary>
+''' Runs one SQL statement against the database that My.Settings' ConnectionString names.
+''' </summary>
+Public Class clsDatabase
+    Private Shared Function GetConnectionString() As String
+        Return My.Settings("ConnectionString")
+    End Function
+
+    ''' <summary>
+    ''' Runs any statement, a SELECT as well as an INSERT, UPDATE or DELETE, with its ?
+    ''' parameters bound in the order given, and returns the rows it gives back (none for the
+    ''' others).
+    ''' </summary>
+    Public Shared Function GetDT(ByVal sSql As String, ByVal ParamArray aParameters() As OleDbParameter) As DataTable
+        Dim conn As OleDbConnection = Nothing
+        Dim dt As New DataTable
+        Try
+            Dim sConnectionString As String = GetConnectionString()
+            conn = New OleDbConnection(sConnectionString)
+            conn.Open()
+            Dim cmnd As OleDbCommand = conn.CreateCommand
+            cmnd.CommandText = sSql
+            cmnd.CommandType = CommandType.Text
+            For Each prm As OleDbParameter In aParameters
+                cmnd.Parameters.Add(prm)
+            Next
+
+            Dim da As New OleDbDataAdapter(cmnd)
+            da.Fill(dt)
+        Finally
+            If Not (conn Is Nothing) Then
+                conn.Close()
+            End If
+        End Try
+        Return dt
+    End Function
+End Class
+
+''' <summary>
 ''' Reads and inserts tournament teams (EKPloeg). Every text value read is trimmed.
 ''' </summary>
 Public Class clsEKploegDA
