@@ -11,8 +11,12 @@ Friend Class Scherm
 
     Public Sub New(Optional ByVal sTab As String = "tabDeelnemers")
         Form.Show()
-        Application.DoEvents()
+        Toon(sTab)
+    End Sub
+
+    Public Sub Toon(ByVal sTab As String)
         Form.tabControl.SelectedTab = Form.tabControl.TabPages(sTab)
+        Application.DoEvents()
     End Sub
 
     ''' <summary>
