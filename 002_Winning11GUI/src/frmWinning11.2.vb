@@ -249,6 +249,15 @@ Partial Public Class frmWinning11
 
     End Sub
 
+    Private Sub cboGemeente_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboGemeente.SelectedIndexChanged
+        Dim gemeente As clsGemeente
+        gemeente = cboGemeente.SelectedItem
+
+        sGmnteId = gemeente.GmnteId
+        sPostcode = gemeente.GmntePostcode
+        txtPostcode.Text = sPostcode
+    End Sub
+
     Private Sub DeelnemerToevoegen()
         Dim deelnemer As New clsDeelnemer
         deelnemer.DlnmrVnaam = txtVnaam.Text
