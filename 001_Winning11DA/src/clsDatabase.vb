@@ -40,7 +40,7 @@ Public Class clsDatabase
 End Class
 
 ''' <summary>
-''' Reads and inserts tournament teams (EKPloeg). Every text value read is trimmed.
+''' Reads, inserts and renames tournament teams (EKPloeg). Every text value read is trimmed.
 ''' </summary>
 Public Class clsEKploegDA
     Public Shared Function GetEKploeg() As List(Of clsEKploeg)
@@ -75,6 +75,16 @@ Public Class clsEKploegDA
 
         ' GetDT is used here only to run the insert; the returned table is never read.
         oTabel = clsDatabase.GetDT(sSql, oNaam)
+    End Sub
+
+    Public Shared Sub WijzigEKPloeg(ByVal oEKPloeg As clsEKploeg)
+        Dim oTabel As DataTable
+        ' Placeholders are bound by position: the new Naam first, then the id of the row.
+        Dim sSql As String = "UPDATE EKPloeg SET Naam=? WHERE EKPloegId=?"
+        Dim oNaam As New OleDbParameter("Naam", oEKPloeg.Ploegnaam)
+        Dim oEKPloegId As New OleDbParameter("EKPloegId", oEKPloeg.EKPloegId)
+
+        oTabel = clsDatabase.GetDT(sSql, oNaam, oEKPloegId)
     End Sub
 End Class
 

@@ -369,7 +369,7 @@ Partial Public Class frmWinning11
                     If blnBewerken Then
                         If MessageBox.Show("Wilt u de wijzigingen opslaan?", "Opslaan bevestigen!", _
                                     MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
-                            ScoreWijzigen()
+                            EKPloegWijzigen()
                             SetDefault()
                         Else
                             SetDefault()

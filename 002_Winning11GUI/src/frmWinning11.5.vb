@@ -641,6 +641,7 @@ Partial Public Class frmWinning11
     Sub Opvullen_cboAlleploegen()
 
         cboAlleploegen.Text = "(Bekijk ploegen)"
+        cboAlleploegen.Items.Clear()
         For Each ploeg As clsEKploeg In clsEKploegDA.GetEKploeg
             cboAlleploegen.Items.Add(ploeg)
         Next

@@ -226,6 +226,22 @@ Partial Public Class frmWinning11
 
     End Sub
 
+    Private Sub EKPloegWijzigen()
+
+        Dim sEKPloeg As New clsEKploeg
+        ' The team keeps the id that choosing it in cboEKPloegen put in txtEKPloegId.
+        sEKPloeg.EKPloegId = txtEKPloegId.Text
+        sEKPloeg.Ploegnaam = txtEKPloegNaam.Text
+
+        Try
+            clsEKploegDA.WijzigEKPloeg(sEKPloeg)
+            MessageBox.Show("EKPloeg is gewijzigd")
+        Catch ex As Exception
+            Debug.WriteLine(ex.Message)
+        End Try
+
+    End Sub
+
 #End Region
 
 End Class
