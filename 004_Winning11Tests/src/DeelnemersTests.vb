@@ -3,19 +3,10 @@
 ''' </summary>
 <TestFixture, Apartment(System.Threading.ApartmentState.STA)>
 Public Class DeelnemersTests
-    Private oScherm As Scherm
-    Private f As frmWinning11
+    Inherits SchermTests
 
-    <SetUp>
-    Public Sub Open()
-        TestDatabase.NieuwGevuld()
-        oScherm = New Scherm("tabDeelnemers")
-        f = oScherm.Form
-    End Sub
-
-    <TearDown>
-    Public Sub Sluit()
-        oScherm.Dispose()
+    Public Sub New()
+        MyBase.New("tabDeelnemers")
     End Sub
 
     Private Sub VulIn(ByVal sNaam As String, ByVal sEmail As String, ByVal sGebDatum As String, ByVal sTelnr As String)

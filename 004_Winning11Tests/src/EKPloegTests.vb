@@ -3,19 +3,10 @@
 ''' </summary>
 <TestFixture, Apartment(System.Threading.ApartmentState.STA)>
 Public Class EKPloegTests
-    Private oScherm As Scherm
-    Private f As frmWinning11
+    Inherits SchermTests
 
-    <SetUp>
-    Public Sub Open()
-        TestDatabase.NieuwGevuld()
-        oScherm = New Scherm("tabEKPloeg")
-        f = oScherm.Form
-    End Sub
-
-    <TearDown>
-    Public Sub Sluit()
-        oScherm.Dispose()
+    Public Sub New()
+        MyBase.New("tabEKPloeg")
     End Sub
 
     <Test>

@@ -83,3 +83,35 @@ Friend Class Scherm
         Form.Dispose()
     End Sub
 End Class
+
+''' <summary>
+''' A fixture whose every test starts the form on a fresh filled database, on its own tab.
+''' </summary>
+Public MustInherit Class SchermTests
+    Private ReadOnly sTab As String
+    Friend oScherm As Scherm
+    Friend f As frmWinning11
+
+    Protected Sub New(ByVal sTabNaam As String)
+        sTab = sTabNaam
+    End Sub
+
+    ''' <summary>
+    ''' What a fixture adds to the database before the form is opened.
+    ''' </summary>
+    Protected Overridable Sub Vul()
+    End Sub
+
+    <SetUp>
+    Public Sub Open()
+        TestDatabase.NieuwGevuld()
+        Vul()
+        oScherm = New Scherm(sTab)
+        f = oScherm.Form
+    End Sub
+
+    <TearDown>
+    Public Sub Sluit()
+        oScherm.Dispose()
+    End Sub
+End Class

@@ -4,20 +4,14 @@
 ''' </summary>
 <TestFixture, Apartment(System.Threading.ApartmentState.STA)>
 Public Class ScoresTests
-    Private oScherm As Scherm
-    Private f As frmWinning11
+    Inherits SchermTests
 
-    <SetUp>
-    Public Sub Open()
-        TestDatabase.NieuwGevuld()
-        Voer("INSERT INTO Scores(SpelerId,SpeeldagId,PuntenGoal,PuntenAanbieder,Punten45Min,PuntenCleanSheet,Strafpunten) VALUES (1,1,'0','0','2','3','0'),(1,3,'5','2','2','0','-1')")
-        oScherm = New Scherm("tabScores")
-        f = oScherm.Form
+    Public Sub New()
+        MyBase.New("tabScores")
     End Sub
 
-    <TearDown>
-    Public Sub Sluit()
-        oScherm.Dispose()
+    Protected Overrides Sub Vul()
+        Voer("INSERT INTO Scores(SpelerId,SpeeldagId,PuntenGoal,PuntenAanbieder,Punten45Min,PuntenCleanSheet,Strafpunten) VALUES (1,1,'0','0','2','3','0'),(1,3,'5','2','2','0','-1')")
     End Sub
 
     Private Sub KiesScore(ByVal sSpeeldag As String)
