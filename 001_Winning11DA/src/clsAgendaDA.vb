@@ -6,7 +6,7 @@ Public Class clsAgendaDA
     ''' <param name="sDagId">DagId = geeft tblAgenda.DagId terug</param>
     Public Shared Function GetAgendaDag(ByVal sDatum As String, ByVal sDagId As String) As List(Of Data.clsAgenda)
         Dim sql As String
-        sql = "SELECT * FROM tblSportcategorie INNER JOIN (tblLeraar INNER JOIN ((tblActiviteit INNER JOIN (prmUur INNER JOIN (prmDag INNER JOIN tblAgenda ON prmDag.DagId = tblAgenda.DagId) ON prmUur.UurId = tblAgenda.UurId) ON tblActiviteit.ActiviteitId = tblAgenda.ActiviteitId) INNER JOIN tblAgendaLid ON tblAgenda.AgendaId = tblAgendaLid.AgendaId) ON tblLeraar.LeraarId = tblAgenda.LeraarId) ON tblSportcategorie.SportcategorieId = tblActiviteit.SportcategorieId WHERE (((tblActiviteit.Begindatum)<=?) AND ((tblActiviteit.Einddatum)>=?) AND ((tblAgenda.DagId) = ?))"
+        sql = "SELECT * FROM tblSportcategorie INNER JOIN (tblLeraar INNER JOIN (tblActiviteit INNER JOIN (prmUur INNER JOIN (prmDag INNER JOIN tblAgenda ON prmDag.DagId = tblAgenda.DagId) ON prmUur.UurId = tblAgenda.UurId) ON tblActiviteit.ActiviteitId = tblAgenda.ActiviteitId) ON tblLeraar.LeraarId = tblAgenda.LeraarId) ON tblSportcategorie.SportcategorieId = tblActiviteit.SportcategorieId WHERE (((tblActiviteit.Begindatum)<=?) AND ((tblActiviteit.Einddatum)>=?) AND ((tblAgenda.DagId) = ?))"
         Dim prmActiv_StartD As New OleDbParameter("tblActiviteit.Begindatum", sDatum)
         Dim prmActiv_EindD As New OleDbParameter("tblActiviteit.Einddatum", sDatum)
         Dim prmAgendaDag As New OleDbParameter("tblAgenda.DagId", sDagId)
@@ -25,7 +25,7 @@ Public Class clsAgendaDA
             oAgenda.Dag = Convert.ToString(dr("tblAgenda.DagId")).Trim()
             oAgenda.Uur = Convert.ToString(dr("tblAgenda.UurId")).Trim()
             oAgenda.ActiviteitId = Convert.ToString(dr("tblAgenda.ActiviteitId")).Trim()
-            oAgenda.Id = Convert.ToString(dr("tblAgenda.AgendaId")).Trim()
+            oAgenda.Id = Convert.ToString(dr("AgendaId")).Trim()
             oAgenda.LeraarId = Convert.ToString(dr("tblAgenda.LeraarId")).Trim()
             aAgenda.Add(oAgenda)
         Next

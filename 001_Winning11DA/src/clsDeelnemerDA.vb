@@ -45,6 +45,10 @@ Public Class clsDeelnemerDA
 
         Dim dt As DataTable
         dt = clsDatabase.GetDT(sql, prmDlnmrId)
+        ' Nobody has this id.
+        If dt.Rows.Count = 0 Then
+            Return Nothing
+        End If
 
         Dim dr As DataRow
         dr = dt.Rows(0)
@@ -67,6 +71,10 @@ Public Class clsDeelnemerDA
 
         Dim dt As DataTable
         dt = clsDatabase.GetDT(sql, prmNaam, prmVNaam)
+        ' Nobody has this name.
+        If dt.Rows.Count = 0 Then
+            Return Nothing
+        End If
 
         Dim dr As DataRow
         dr = dt.Rows(0)

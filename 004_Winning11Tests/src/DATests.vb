@@ -18,19 +18,26 @@ Public Class DATests
         Voer("INSERT INTO prmDag DEFAULT VALUES")
         Voer("INSERT INTO prmDag DEFAULT VALUES")
         Voer("INSERT INTO tblActiviteit(SportcategorieId,Begindatum,Einddatum) VALUES (1,'2026-09-01','2027-06-30'),(1,'2025-09-01','2026-06-30')")
-        ' Agenda 1: the running activity on day 2; 2: the same on day 1; 3: an activity that has ended.
-        Voer("INSERT INTO tblAgenda(DagId,UurId,ActiviteitId,LeraarId) VALUES (2,1,1,2),(1,1,1,1),(2,1,2,1)")
-        Voer("INSERT INTO tblAgendaLid(AgendaId) VALUES (1),(2),(3)")
+        ' Agenda 1: the running activity on day 2, with two members; 2: the same on day 1; 3: an
+        ' activity that has ended; 4: the running activity on day 2, with no members yet.
+        Voer("INSERT INTO tblAgenda(DagId,UurId,ActiviteitId,LeraarId) VALUES (2,1,1,2),(1,1,1,1),(2,1,2,1),(2,1,1,1)")
+        Voer("INSERT INTO tblAgendaLid(AgendaId) VALUES (1),(1),(2),(3)")
 
         Dim aAgenda As List(Of clsAgenda) = clsAgendaDA.GetAgendaDag("2026-12-16", "2")
 
-        Assert.That(aAgenda.Count, Iz.EqualTo(1))
-        Assert.That(aAgenda(0).Id, Iz.EqualTo("1"))
-        Assert.That(aAgenda(0).Dag, Iz.EqualTo("2"))
-        Assert.That(aAgenda(0).Uur, Iz.EqualTo("1"))
-        Assert.That(aAgenda(0).ActiviteitId, Iz.EqualTo("1"))
-        Assert.That(aAgenda(0).LeraarId, Iz.EqualTo("2"))
-        Assert.That(clsAgendaDA.GetAgendaId("1").Select(Function(o) o.Id), Iz.EqualTo({"1", "2"}))
+        Assert.That(aAgenda.Select(Function(o) o.Id), Iz.EquivalentTo({"1", "4"}))
+        Dim oEerste As clsAgenda = aAgenda.Single(Function(o) o.Id = "1")
+        Assert.That(oEerste.Dag, Iz.EqualTo("2"))
+        Assert.That(oEerste.Uur, Iz.EqualTo("1"))
+        Assert.That(oEerste.ActiviteitId, Iz.EqualTo("1"))
+        Assert.That(oEerste.LeraarId, Iz.EqualTo("2"))
+        Assert.That(clsAgendaDA.GetAgendaId("1").Select(Function(o) o.Id), Iz.EqualTo({"1", "2", "4"}))
+    End Sub
+
+    <Test>
+    Public Sub GetDeelnemerId_GeeftNothingVoorEenOnbekendeNaam()
+        Assert.That(clsDeelnemerDA.GetDeelnemerId("Janssens", "An").DlnmrId, Iz.EqualTo("2"))
+        Assert.That(clsDeelnemerDA.GetDeelnemerId("Janssen", "An"), Iz.Null)
     End Sub
 
     <Test>
