@@ -78,7 +78,7 @@ Partial Class Preloader
         Me.Version.Name = "Version"
         Me.Version.Size = New System.Drawing.Size(241, 20)
         Me.Version.TabIndex = 1
-        Me.Version.Text = "Versie1"
+        Me.Version.Text = "Versie {0}.{1}"
         '
         'Copyright
         '

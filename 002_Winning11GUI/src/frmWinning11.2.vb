@@ -543,6 +543,9 @@ Partial Public Class frmWinning11
     Private Sub GetMCTPloegDeelnemer(ByVal DlnmrId As String)
         Dim deelnemer As clsDeelnemer
         deelnemer = clsDeelnemerDA.GetDeelnemerById(DlnmrId)
+        If deelnemer Is Nothing Then
+            Exit Sub
+        End If
 
         txtMCTNaam.Text = deelnemer.DlnmrNaam
         txtMCTVnaam.Text = deelnemer.DlnmrVnaam

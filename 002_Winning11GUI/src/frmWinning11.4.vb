@@ -51,9 +51,14 @@ Partial Public Class frmWinning11
                         strBoodschap = strBoodschap + vbCrLf + "Telefoonnummer"
                         blnHulp = False
                     End If
+                    ' Saving looks the municipality up by this text, so it must be one of the list.
+                    If cboGemeente.FindStringExact(cboGemeente.Text) = -1 Then
+                        strBoodschap = strBoodschap + vbCrLf + "Gemeente"
+                        blnHulp = False
+                    End If
                 End If
                 ' Reached only when every required field was filled, so False here means a format
-                ' check failed.
+                ' or municipality check failed.
                 If blnHulp = False Then
                     MessageBox.Show("U heeft de volgende velden niet of niet correct ingevuld : " & vbCrLf & strBoodschap, _
                                     "Opgelet", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
@@ -199,9 +204,11 @@ Partial Public Class frmWinning11
                     ElseIf blnNieuw Then
                         If MessageBox.Show("Wilt u de MCTPloeg aanmaken?", "Opslaan bevestigen!", _
                                      MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
-                            ' Runs only after Yes. The team record is added before its players.
-                            MCTPloegToevoegen()
-                            MCTSpelersToevoegen()
+                            ' Runs only after Yes. The team record is added before its players, and
+                            ' they are added only once the team is stored.
+                            If MCTPloegToevoegen() Then
+                                MCTSpelersToevoegen()
+                            End If
                             SetDefault()
                         Else
                             SetDefault()
@@ -422,16 +429,17 @@ Partial Public Class frmWinning11
     End Function
 
     ''' <summary>
-    ''' Checks only the shape day/month/year with slashes: day 1-31 and month 1-12, each with an
-    ''' optional leading zero, and a year from 1900 to 2099. "5/6/1985" passes. Day and month are
-    ''' checked apart from each other, so "31/02/1985" passes too.
+    ''' Checks only the shape day/month/year with slashes, with nothing before or after it: day 1-31
+    ''' and month 1-12, each with an optional leading zero, and a year from 1900 to 2099.
+    ''' "5/6/1985" passes. Day and month are checked apart from each other, so "31/02/1985" passes
+    ''' too.
     ''' </summary>
     Public Function IsValidDate(ByVal strIn As String) As Boolean
         'Checks if an input like 12/06/1985 is an valid date
 
         Return Regex.IsMatch( _
             strIn, _
-            "(0?[1-9]|[12][0-9]|3[01])[/](0?[1-9]|1[012])[/](19|20)\d\d" _
+            "^(0?[1-9]|[12][0-9]|3[01])[/](0?[1-9]|1[012])[/](19|20)\d\d$" _
                             )
     End Function
 

@@ -198,9 +198,12 @@ Partial Public Class frmWinning11
 
     Private Sub Invullen_MCTDlnmr()
         Dim Dlnmr As clsDeelnemer
-        ' This relies on a selected item. The items come from Opvullen_cboMCTNaam and are always
-        ' clsDeelnemer objects.
+        ' The items come from Opvullen_cboMCTNaam and are always clsDeelnemer objects. When the
+        ' selection goes back to none there is no participant to show.
         Dlnmr = cboMCTNaam.SelectedItem
+        If Dlnmr Is Nothing Then
+            Exit Sub
+        End If
 
         txtMCTVnaam.Text = Dlnmr.DlnmrVnaam
     End Sub
@@ -312,36 +315,38 @@ Partial Public Class frmWinning11
 
 #Region "MCTPloeg toevoegen"
 
-    Private Sub MCTPloegToevoegen()
-        ' The participant is found again by the selected text together with the first name. The
-        ' formation is found again by its display text, and its id is what gets stored.
-        Dim Deelnemer As clsDeelnemer = clsDeelnemerDA.GetDeelnemerId(cboMCTNaam.Text, txtMCTVnaam.Text)
-        Dim MctPloeg As New clsMCTPloeg
-        Dim Opstelling As clsPloegopstelling = clsPloegopstellingDA.GetPloegOpstellingId(cboMCTOpstelling.Text)
-
-
-        MctPloeg.MCTPlgNaam = txtMCTPloeg.Text
-        MctPloeg.MCTPlgOpstellingId = Opstelling.OpstellingId
-        MctPloeg.MCTPlgAantalTransfers = txtMCTTransfer.Text
-        MctPloeg.MCTPlgVanafSpeeldag = cboMCTVnfSpeeldag.Text
-        MctPloeg.MCTDlnmrId = Deelnemer.DlnmrId
-
-        ' A failure is only written to the debug output, so the user gets no message. "Ploeg is
-        ' toegevoegd" appears only when the insert returns normally.
+    Private Function MCTPloegToevoegen() As Boolean
+        ' "Ploeg is toegevoegd" appears only when the insert returns normally. Any failure, also
+        ' a participant that is no longer found, is told to the user and returns False.
         Try
+            ' The participant is found again by the selected text together with the first name. The
+            ' formation is found again by its display text, and its id is what gets stored.
+            Dim Deelnemer As clsDeelnemer = clsDeelnemerDA.GetDeelnemerId(cboMCTNaam.Text, txtMCTVnaam.Text)
+            Dim MctPloeg As New clsMCTPloeg
+            Dim Opstelling As clsPloegopstelling = clsPloegopstellingDA.GetPloegOpstellingId(cboMCTOpstelling.Text)
+
+
+            MctPloeg.MCTPlgNaam = txtMCTPloeg.Text
+            MctPloeg.MCTPlgOpstellingId = Opstelling.OpstellingId
+            MctPloeg.MCTPlgAantalTransfers = txtMCTTransfer.Text
+            MctPloeg.MCTPlgVanafSpeeldag = cboMCTVnfSpeeldag.Text
+            MctPloeg.MCTDlnmrId = Deelnemer.DlnmrId
+
             clsMCTPloegDA.VoegMCTPloegToe(MctPloeg)
 
             MessageBox.Show("Ploeg is toegevoegd")
-
+            Return True
 
         Catch ex As Exception
+            MessageBox.Show("Ploeg werd niet toegevoegd, contacteer de databasebeheerder")
             Debug.WriteLine(ex.Message)
+            Return False
         End Try
 
 
 
 
-    End Sub
+    End Function
 
 #End Region
 
@@ -596,6 +601,7 @@ Partial Public Class frmWinning11
             MessageBox.Show("Deelnemer is toegevoegd")
 
         Catch ex As Exception
+            MessageBox.Show("Speler werd niet toegevoegd, contacteer de databasebeheerder")
             Debug.WriteLine(ex.Message)
         End Try
 

@@ -153,11 +153,11 @@ Partial Public Class frmWinning11
         ' the first list.
         sScore.SpeeldagId = cboScoresSpeeldagen2.Text
 
-        ' On failure no message is shown; the error only goes to the debug output.
         Try
             clsScoresDA.VoegScoreToe(sScore)
             MessageBox.Show("Score is toegevoegd")
         Catch ex As Exception
+            MessageBox.Show("Score werd niet toegevoegd, contacteer de databasebeheerder")
             Debug.WriteLine(ex.Message)
         End Try
     End Sub
@@ -221,6 +221,7 @@ Partial Public Class frmWinning11
             clsEKploegDA.VoegEKPloegToe(sEKPloeg)
             MessageBox.Show("EKPloeg is toegevoegd")
         Catch ex As Exception
+            MessageBox.Show("EKPloeg werd niet toegevoegd, contacteer de databasebeheerder")
             Debug.WriteLine(ex.Message)
         End Try
 
@@ -237,6 +238,7 @@ Partial Public Class frmWinning11
             clsEKploegDA.WijzigEKPloeg(sEKPloeg)
             MessageBox.Show("EKPloeg is gewijzigd")
         Catch ex As Exception
+            MessageBox.Show("EKPloeg werd niet gewijzigd, contacteer de databasebeheerder")
             Debug.WriteLine(ex.Message)
         End Try
 

@@ -406,6 +406,7 @@ Partial Class frmWinning11
         Me.txtPasswoord.Location = New System.Drawing.Point(419, 298)
         Me.txtPasswoord.MaxLength = 20
         Me.txtPasswoord.Name = "txtPasswoord"
+        Me.txtPasswoord.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtPasswoord.Size = New System.Drawing.Size(136, 20)
         Me.txtPasswoord.TabIndex = 42
         '

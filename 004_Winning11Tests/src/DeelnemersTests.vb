@@ -29,6 +29,8 @@ Public Class DeelnemersTests
                     Iz.EqualTo({"Jan", "1", "Kerkstraat 1", "jan@voorbeeld.be", "25/06/1985", "050/12.34.56", "M", "geheim"}))
         Assert.That({f.cboGemeente.Text, f.txtPostcode.Text}, Iz.EqualTo({"Brugge", "8000"}))
         Assert.That(oScherm.Teksten(f.cboPloegen), Iz.EqualTo({"De Winnaars"}))
+        ' The password is kept for Bewerken, but not shown.
+        Assert.That(f.txtPasswoord.PasswordChar, Iz.EqualTo("*"c))
     End Sub
 
     <Test>
@@ -80,7 +82,8 @@ Public Class DeelnemersTests
         f.txtEmail.Text = "lies.voorbeeld.be"
         f.txtGebDatum.Text = "1992-04-03"
         f.txtTelnr.Text = "091234567"
-        Assert.That(oScherm.Opslaan(), Iz.EqualTo({"U heeft de volgende velden niet of niet correct ingevuld : " & vbCrLf & "Email" & vbCrLf & "Geboortedatum" & vbCrLf & "Telefoonnummer"}))
+        f.cboGemeente.Text = "Gentbrugge"
+        Assert.That(oScherm.Opslaan(), Iz.EqualTo({"U heeft de volgende velden niet of niet correct ingevuld : " & vbCrLf & "Email" & vbCrLf & "Geboortedatum" & vbCrLf & "Telefoonnummer" & vbCrLf & "Gemeente"}))
 
         Assert.That(Lees("SELECT count(*) FROM Deelnemer"), Iz.EqualTo("2"))
     End Sub

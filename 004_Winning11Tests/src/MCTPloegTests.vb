@@ -51,6 +51,16 @@ Public Class MCTPloegTests
     End Sub
 
     <Test>
+    Public Sub Nieuw_VoegtGeenSpelersToeAlsDePloegNietWerdOpgeslagen()
+        Voer("CREATE TRIGGER Vol BEFORE INSERT ON MCTPloeg BEGIN SELECT RAISE(ABORT, 'database vol'); END")
+        StelOp("Wouters", "Maes", "Jacobs", "Mertens", "Willems", "Goossens", "Dubois", "Dupont", "Hermans", "Smets", "Aerts")
+
+        Assert.That(oScherm.Opslaan(), Iz.EqualTo({"Wilt u de MCTPloeg aanmaken?", "Ploeg werd niet toegevoegd, contacteer de databasebeheerder"}))
+
+        Assert.That(Lees("SELECT (SELECT count(*) FROM MCTPloeg) || '|' || (SELECT count(*) FROM MCTPloegSpeler)"), Iz.EqualTo("1|11"))
+    End Sub
+
+    <Test>
     Public Sub Opslaan_WeigertEenLegePositieEnTweeKeerDezelfdeSpeler()
         StelOp("Wouters", "Maes", "Jacobs", "Mertens", "Willems", "Goossens", "Dubois", "Dupont", "Hermans", "Smets", "")
         Assert.That(oScherm.Opslaan(), Iz.EqualTo({"U heeft de volgende velden niet of niet correct ingevuld : " & vbCrLf & vbCrLf & "Aanvallende opstelling velden"}))
