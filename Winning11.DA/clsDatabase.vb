@@ -226,9 +226,9 @@ Public Class clsMCTPloegDA
         Dim oTabel As DataTable = clsDatabase.GetDT(sSql)
         ' An aggregate query always returns exactly one row, so Rows(0) exists even for an empty
         ' table. MAX is then DBNull, and this returns "".
-        Dim sHoogsteId As DataRow = oTabel.Rows(0)
+        Dim oRow As DataRow = oTabel.Rows(0)
 
-        GetLaatstePloegId = Convert.ToString(sHoogsteId("HoogsteId")).Trim()
+        GetLaatstePloegId = Convert.ToString(oRow("HoogsteId")).Trim()
     End Function
 
 End Class
@@ -311,19 +311,19 @@ Public Class clsPloegopstellingDA
     End Function
 
     ''' <summary>
-    ''' Despite its name, this returns the whole formation looked up by Naam. It throws when the
-    ''' name is unknown, and with duplicate names it takes the first returned row.
+    ''' The whole formation looked up by Naam. It throws when the name is unknown, and with
+    ''' duplicate names it takes the first returned row.
     ''' </summary>
-    Public Shared Function GetPloegOpstellingId(ByVal sPloegOpstelling As String) As clsPloegOpstelling
+    Public Shared Function GetPloegOpstellingByNaam(ByVal sPloegOpstelling As String) As clsPloegOpstelling
         Dim sSql As String = "SELECT * FROM PloegOpstelling WHERE Naam =?"
         Dim oPloegOpstellingNaam As New OleDbParameter("Naam", sPloegOpstelling)
 
         Dim oTabel As DataTable = clsDatabase.GetDT(sSql, oPloegOpstellingNaam)
         Dim oRijPloegopstelling As DataRow = oTabel.Rows(0)
 
-        GetPloegOpstellingId = New clsPloegopstelling
-        GetPloegOpstellingId.OpstellingId = Convert.ToString(oRijPloegopstelling("PloegOpstellingId")).Trim()
-        GetPloegOpstellingId.OpstellingNaam = Convert.ToString(oRijPloegopstelling("Naam")).Trim()
+        GetPloegOpstellingByNaam = New clsPloegopstelling
+        GetPloegOpstellingByNaam.OpstellingId = Convert.ToString(oRijPloegopstelling("PloegOpstellingId")).Trim()
+        GetPloegOpstellingByNaam.OpstellingNaam = Convert.ToString(oRijPloegopstelling("Naam")).Trim()
     End Function
 
 End Class

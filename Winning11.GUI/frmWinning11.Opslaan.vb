@@ -18,10 +18,10 @@ Partial Public Class frmWinning11
         Select Case tabControl.SelectedTab.Name
             Case "tabDeelnemers"
                 'Naam, VNaam, Email, Geboortedatum, Adres, TelNr, GemeenteId
-                Dim blnHulp As Boolean
+                Dim blnGeldig As Boolean
                 ' Starts True. Each failed check clears it and appends the field name, so a single
                 ' message lists every bad field at once.
-                blnHulp = True
+                blnGeldig = True
                 Dim strBoodschap As String
 
                 'blnNieuw = 'en blnBewerken mogen niet false zijn
@@ -41,25 +41,25 @@ Partial Public Class frmWinning11
                         ' passes, the next failing check appends to Nothing, which VB treats as an
                         ' empty string, so the list then starts with a blank line.
                         strBoodschap = "Email"
-                        blnHulp = False
+                        blnGeldig = False
                     End If
                     If IsValidDate(txtGebDatum.Text) = False Then
                         strBoodschap = strBoodschap + vbCrLf + "Geboortedatum"
-                        blnHulp = False
+                        blnGeldig = False
                     End If
                     If IsValidTelNr(txtTelnr.Text) = False Then
                         strBoodschap = strBoodschap + vbCrLf + "Telefoonnummer"
-                        blnHulp = False
+                        blnGeldig = False
                     End If
                     ' Saving looks the municipality up by this text, so it must be one of the list.
                     If cboGemeente.FindStringExact(cboGemeente.Text) = -1 Then
                         strBoodschap = strBoodschap + vbCrLf + "Gemeente"
-                        blnHulp = False
+                        blnGeldig = False
                     End If
                 End If
                 ' Reached only when every required field was filled, so False here means a format
                 ' or municipality check failed.
-                If blnHulp = False Then
+                If blnGeldig = False Then
                     MessageBox.Show("U heeft de volgende velden niet of niet correct ingevuld : " & vbCrLf & strBoodschap, _
                                     "Opgelet", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
                     Exit Select
@@ -93,8 +93,8 @@ Partial Public Class frmWinning11
                 End If
                 'MCTPloeg
             Case "tabMCTPloeg"
-                Dim blnHulp As Boolean
-                blnHulp = True
+                Dim blnGeldig As Boolean
+                blnGeldig = True
                 Dim strBoodschap As String
 
                 'blnNieuw = 'en blnBewerken mogen niet false zijn
@@ -115,7 +115,7 @@ Partial Public Class frmWinning11
                             cboLM.Text = "" Or cboRM.Text = "" Or cboMC.Text = "" Or cboMC2.Text = "" Or _
                             cboST.Text = "" Or cboST3.Text = "" Then
                                 strBoodschap = strBoodschap + vbCrLf + "Klassieke opstelling velden"
-                                blnHulp = False
+                                blnGeldig = False
                             Else
                                 ' Only the listed pairs are compared: RB with LB, CB with CB2,
                                 ' every pair among LM, MC, MC2 and RM, and ST with ST3. GK is
@@ -131,7 +131,7 @@ Partial Public Class frmWinning11
                                     Or cboMC2.Text = cboRM.Text _
                                     Or cboST.Text = cboST3.Text Then
                                     strBoodschap = strBoodschap + vbCrLf + "2 dezelde spelers zijn niet toegelaten"
-                                    blnHulp = False
+                                    blnGeldig = False
                                 End If
                             End If
                         Case "Aanvallend"
@@ -139,7 +139,7 @@ Partial Public Class frmWinning11
                                 cboLM.Text = "" Or cboRM.Text = "" Or cboMC3.Text = "" Or cboST2.Text = "" Or _
                                 cboST.Text = "" Or cboST3.Text = "" Then
                                 strBoodschap = strBoodschap + vbCrLf + "Aanvallende opstelling velden"
-                                blnHulp = False
+                                blnGeldig = False
                             Else
                                 ' Compares RB with LB, CB with CB2, every pair among LM, MC3 and
                                 ' RM, and every pair among the three strikers.
@@ -152,7 +152,7 @@ Partial Public Class frmWinning11
                                     Or cboST.Text = cboST3.Text _
                                     Or cboST2.Text = cboST3.Text Then
                                     strBoodschap = strBoodschap + vbCrLf + "2 dezelde spelers zijn niet toegelaten"
-                                    blnHulp = False
+                                    blnGeldig = False
                                 End If
                             End If
                         Case "Verdedigend"
@@ -160,7 +160,7 @@ Partial Public Class frmWinning11
                                 cboLM.Text = "" Or cboRM.Text = "" Or cboMC.Text = "" Or cboMC2.Text = "" Or cboMC3.Text = "" _
                                 Or cboST2.Text = "" Then
                                 strBoodschap = strBoodschap + vbCrLf + "Verdedigende opstelling velden"
-                                blnHulp = False
+                                blnGeldig = False
                             Else
                                 ' Compares RB with LB, CB with CB2, and all ten pairs among LM,
                                 ' MC, MC2, MC3 and RM. ST2 is the only striker here, so it has
@@ -178,14 +178,14 @@ Partial Public Class frmWinning11
                                         Or cboMC2.Text = cboRM.Text _
                                         Or cboMC3.Text = cboRM.Text Then
                                     strBoodschap = strBoodschap + vbCrLf + "2 dezelde spelers zijn niet toegelaten"
-                                    blnHulp = False
+                                    blnGeldig = False
                                 End If
                             End If
                     End Select
 
                 End If
                 ' False here can also mean an incomplete or repeated position in the line-up.
-                If blnHulp = False Then
+                If blnGeldig = False Then
                     MessageBox.Show("U heeft de volgende velden niet of niet correct ingevuld : " & vbCrLf & strBoodschap, _
                                     "Opgelet", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
                     Exit Select
@@ -220,8 +220,8 @@ Partial Public Class frmWinning11
                 End If
                 'EKSpeler
             Case "tabEKSpeler"
-                Dim blnHulp As Boolean
-                blnHulp = True
+                Dim blnGeldig As Boolean
+                blnGeldig = True
                 Dim strBoodschap As String
 
                 'blnNieuw = 'en blnBewerken mogen niet false zijn
@@ -238,10 +238,10 @@ Partial Public Class frmWinning11
                     'de velden moeten juist ingevuld zijn.
                     If IsNumeric(txtWaarde.Text) = False Then
                         strBoodschap = "Waarde"
-                        blnHulp = False
+                        blnGeldig = False
                     End If
                 End If
-                If blnHulp = False Then
+                If blnGeldig = False Then
                     MessageBox.Show("U heeft de volgende velden niet of niet correct ingevuld : " & vbCrLf & strBoodschap, _
                                     "Opgelet", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
                     Exit Select
@@ -273,8 +273,8 @@ Partial Public Class frmWinning11
                 End If
                 'Scores
             Case "tabScores"
-                Dim blnHulp As Boolean
-                blnHulp = True
+                Dim blnGeldig As Boolean
+                blnGeldig = True
                 Dim strBoodschap As String
 
                 'blnNieuw = 'en blnBewerken mogen niet false zijn
@@ -294,26 +294,26 @@ Partial Public Class frmWinning11
                     'de velden moeten juist ingevuld zijn.
                     If IsNumeric(txtPuntenGoal.Text) = False Then
                         strBoodschap = strBoodschap + vbCrLf + "Punten goal waarde"
-                        blnHulp = False
+                        blnGeldig = False
                     End If
                     If IsNumeric(txtPuntenAanbieder.Text) = False Then
                         strBoodschap = strBoodschap + vbCrLf + "Punten aanbieder waarde"
-                        blnHulp = False
+                        blnGeldig = False
                     End If
                     If IsNumeric(txtPunten45min.Text) = False Then
                         strBoodschap = strBoodschap + vbCrLf + "Punten 45min waarde"
-                        blnHulp = False
+                        blnGeldig = False
                     End If
                     If IsNumeric(txtPuntenCleansheet.Text) = False Then
                         strBoodschap = strBoodschap + vbCrLf + "Punten cleansheet waarde"
-                        blnHulp = False
+                        blnGeldig = False
                     End If
                     If IsNumeric(txtStrafpuntenTegen.Text) = False Then
                         strBoodschap = strBoodschap + vbCrLf + "Strafpunten tegen waarde"
-                        blnHulp = False
+                        blnGeldig = False
                     End If
                 End If
-                If blnHulp = False Then
+                If blnGeldig = False Then
                     MessageBox.Show("U heeft de volgende velden niet of niet correct ingevuld : " & vbCrLf & strBoodschap, _
                                     "Opgelet", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
                     Exit Select
@@ -345,8 +345,8 @@ Partial Public Class frmWinning11
                 End If
                 'EKPloeg
             Case "tabEKPloeg"
-                Dim blnHulp As Boolean
-                blnHulp = True
+                Dim blnGeldig As Boolean
+                blnGeldig = True
                 Dim strBoodschap As String
 
                 'blnNieuw = 'en blnBewerken mogen niet false zijn
@@ -363,10 +363,10 @@ Partial Public Class frmWinning11
                     'de velden moeten juist ingevuld zijn.
                     If IsNumeric(txtEKPloegNaam.Text) Then
                         strBoodschap = "Geen getallen AUB"
-                        blnHulp = False
+                        blnGeldig = False
                     End If
                 End If
-                If blnHulp = False Then
+                If blnGeldig = False Then
                     MessageBox.Show("U heeft de volgende velden niet of niet correct ingevuld : " & vbCrLf & strBoodschap, _
                                     "Opgelet", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
                     Exit Select

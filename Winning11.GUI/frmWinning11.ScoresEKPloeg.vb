@@ -76,16 +76,16 @@ Partial Public Class frmWinning11
     End Sub
 
     Private Sub invullen_speeldag()
-        Dim aSpeeldagen As clsScores = CType(cboScoresSpeeldagen.SelectedItem, clsScores)
-        GetSpeeldag(aSpeeldagen.SpeeldagId)
+        Dim aSpeeldag As clsScores = CType(cboScoresSpeeldagen.SelectedItem, clsScores)
+        GetSpeeldag(aSpeeldag.SpeeldagId)
     End Sub
 
     ''' <summary>
     ''' The second match-day list holds clsSpeeldag items, while the first holds clsScores items.
     ''' </summary>
     Private Sub invullen_speeldag2()
-        Dim aSpeeldagen As clsSpeeldag = CType(cboScoresSpeeldagen2.SelectedItem, clsSpeeldag)
-        GetSpeeldag(aSpeeldagen.SpeeldagId)
+        Dim aSpeeldag As clsSpeeldag = CType(cboScoresSpeeldagen2.SelectedItem, clsSpeeldag)
+        GetSpeeldag(aSpeeldag.SpeeldagId)
     End Sub
 
     Private Sub GetSpeeldag(ByVal sSplDag As String)
@@ -139,22 +139,22 @@ Partial Public Class frmWinning11
 
     Private Sub ScoreToevoegen()
 
-        Dim sScore As New clsScores
-        Dim sSpeler As clsSpeler = CType(cboAllespelers.SelectedItem, clsSpeler)
+        Dim aScore As New clsScores
+        Dim aSpeler As clsSpeler = CType(cboAllespelers.SelectedItem, clsSpeler)
 
-        sScore.PuntenGoal = txtPuntenGoal.Text
-        sScore.PuntenAanbieder = txtPuntenAanbieder.Text
-        sScore.Punten45Min = txtPunten45min.Text
-        sScore.PuntenCleanSheet = txtPuntenCleansheet.Text
-        sScore.Strafpunten = txtStrafpuntenTegen.Text
+        aScore.PuntenGoal = txtPuntenGoal.Text
+        aScore.PuntenAanbieder = txtPuntenAanbieder.Text
+        aScore.Punten45Min = txtPunten45min.Text
+        aScore.PuntenCleanSheet = txtPuntenCleansheet.Text
+        aScore.Strafpunten = txtStrafpuntenTegen.Text
 
-        sScore.SpelerId = sSpeler.SpelerId
+        aScore.SpelerId = aSpeler.SpelerId
         ' Adding and changing take the match day from the second list's text, while deleting uses
         ' the first list.
-        sScore.SpeeldagId = cboScoresSpeeldagen2.Text
+        aScore.SpeeldagId = cboScoresSpeeldagen2.Text
 
         Try
-            clsScoresDA.VoegScoreToe(sScore)
+            clsScoresDA.VoegScoreToe(aScore)
             MessageBox.Show("Score is toegevoegd")
         Catch ex As Exception
             MessageBox.Show("Score werd niet toegevoegd, contacteer de databasebeheerder")
@@ -164,29 +164,29 @@ Partial Public Class frmWinning11
 
 
     Private Sub ScoreWijzigen()
-        Dim sScore As New clsScores
-        Dim sSpeler As clsSpeler = CType(cboAllespelers.SelectedItem, clsSpeler)
+        Dim aScore As New clsScores
+        Dim aSpeler As clsSpeler = CType(cboAllespelers.SelectedItem, clsSpeler)
 
-        sScore.PuntenGoal = txtPuntenGoal.Text
-        sScore.PuntenAanbieder = txtPuntenAanbieder.Text
-        sScore.Punten45Min = txtPunten45min.Text
-        sScore.PuntenCleanSheet = txtPuntenCleansheet.Text
-        sScore.Strafpunten = txtStrafpuntenTegen.Text
+        aScore.PuntenGoal = txtPuntenGoal.Text
+        aScore.PuntenAanbieder = txtPuntenAanbieder.Text
+        aScore.Punten45Min = txtPunten45min.Text
+        aScore.PuntenCleanSheet = txtPuntenCleansheet.Text
+        aScore.Strafpunten = txtStrafpuntenTegen.Text
 
-        sScore.SpelerId = sSpeler.SpelerId
-        sScore.SpeeldagId = cboScoresSpeeldagen2.Text
+        aScore.SpelerId = aSpeler.SpelerId
+        aScore.SpeeldagId = cboScoresSpeeldagen2.Text
 
         ' There is no Try here, so a failing update reaches the caller.
-        clsScoresDA.WijzigScore(sScore)
+        clsScoresDA.WijzigScore(aScore)
         MessageBox.Show("Score is gewijzigd")
     End Sub
 
 
     Private Sub ScoreVerwijderen()
-        Dim sSpeler As clsSpeler = CType(cboAllespelers.SelectedItem, clsSpeler)
+        Dim aSpeler As clsSpeler = CType(cboAllespelers.SelectedItem, clsSpeler)
 
         Try
-            clsScoresDA.VerwijderScore(sSpeler.SpelerId, cboScoresSpeeldagen.Text)
+            clsScoresDA.VerwijderScore(aSpeler.SpelerId, cboScoresSpeeldagen.Text)
             MessageBox.Show("Score is verwijderd")
         Catch ex As Exception
             MessageBox.Show("Score werd niet verwijderd, contacteer de databasebeheerder")
@@ -213,12 +213,12 @@ Partial Public Class frmWinning11
 
     Private Sub EKPloegToevoegen()
 
-        Dim sEKPloeg As New clsEKploeg
+        Dim aEKPloeg As New clsEKploeg
         ' Only the team name is set; the id is not filled here.
-        sEKPloeg.Ploegnaam = txtEKPloegNaam.Text
+        aEKPloeg.Ploegnaam = txtEKPloegNaam.Text
 
         Try
-            clsEKploegDA.VoegEKPloegToe(sEKPloeg)
+            clsEKploegDA.VoegEKPloegToe(aEKPloeg)
             MessageBox.Show("EKPloeg is toegevoegd")
         Catch ex As Exception
             MessageBox.Show("EKPloeg werd niet toegevoegd, contacteer de databasebeheerder")
@@ -229,13 +229,13 @@ Partial Public Class frmWinning11
 
     Private Sub EKPloegWijzigen()
 
-        Dim sEKPloeg As New clsEKploeg
+        Dim aEKPloeg As New clsEKploeg
         ' The team keeps the id that choosing it in cboEKPloegen put in txtEKPloegId.
-        sEKPloeg.EKPloegId = txtEKPloegId.Text
-        sEKPloeg.Ploegnaam = txtEKPloegNaam.Text
+        aEKPloeg.EKPloegId = txtEKPloegId.Text
+        aEKPloeg.Ploegnaam = txtEKPloegNaam.Text
 
         Try
-            clsEKploegDA.WijzigEKPloeg(sEKPloeg)
+            clsEKploegDA.WijzigEKPloeg(aEKPloeg)
             MessageBox.Show("EKPloeg is gewijzigd")
         Catch ex As Exception
             MessageBox.Show("EKPloeg werd niet gewijzigd, contacteer de databasebeheerder")

@@ -386,10 +386,10 @@ Partial Public Class frmWinning11
     Private Sub GetSpelers(ByVal sEKId As String)
         cboEKspelers.Items.Clear()
 
-        For Each spelers As clsSpeler In clsSpelerDA.GetSpelersByEKId(sEKId)
+        For Each speler As clsSpeler In clsSpelerDA.GetSpelersByEKId(sEKId)
             ' As with the teams, the placeholder appears only if the team has at least one player.
             cboEKspelers.Text = "(Bekijk spelers)"
-            cboEKspelers.Items.Add(spelers)
+            cboEKspelers.Items.Add(speler)
         Next
 
     End Sub
@@ -408,12 +408,12 @@ Partial Public Class frmWinning11
     End Sub
 
     Private Sub GetPositieNaam(ByVal PositieId As String)
-        Dim positieNaam As clsPositie = clsPositieDA.GetPositie(PositieId)
+        Dim positie As clsPositie = clsPositieDA.GetPositie(PositieId)
 
         ' This overwrites the raw PositieId that Invullen_Spelergegevens put here a moment
         ' earlier. The same name also goes to the score tab.
-        txtPositie.Text = positieNaam.Positie
-        txtScorePositie.Text = positieNaam.Positie
+        txtPositie.Text = positie.Positie
+        txtScorePositie.Text = positie.Positie
     End Sub
 
     Private Sub cboEKspelers_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboEKspelers.SelectedIndexChanged

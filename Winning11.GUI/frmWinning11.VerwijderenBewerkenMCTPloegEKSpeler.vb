@@ -323,7 +323,7 @@ Partial Public Class frmWinning11
             ' formation is found again by its display text, and its id is what gets stored.
             Dim Deelnemer As clsDeelnemer = clsDeelnemerDA.GetDeelnemerId(cboMCTNaam.Text, txtMCTVnaam.Text)
             Dim MctPloeg As New clsMCTPloeg
-            Dim Opstelling As clsPloegopstelling = clsPloegopstellingDA.GetPloegOpstellingId(cboMCTOpstelling.Text)
+            Dim Opstelling As clsPloegopstelling = clsPloegopstellingDA.GetPloegOpstellingByNaam(cboMCTOpstelling.Text)
 
 
             MctPloeg.MCTPlgNaam = txtMCTPloeg.Text
