@@ -68,23 +68,21 @@ Public Class clsEKploegDA
     End Function
 
     Public Shared Sub VoegEKPloegToe(ByVal oEKPloeg As clsEKploeg)
-        Dim oTabel As DataTable
         ' Only Naam is supplied, so EKPloegId is not set by this insert.
         Dim sSql As String = "INSERT INTO EKPloeg(Naam) Values (?)"
         Dim oNaam As New OleDbParameter("Naam", oEKPloeg.Ploegnaam)
 
-        ' GetDT is used here only to run the insert; the returned table is never read.
-        oTabel = clsDatabase.GetDT(sSql, oNaam)
+        ' GetDT is used here only to run the insert.
+        clsDatabase.GetDT(sSql, oNaam)
     End Sub
 
     Public Shared Sub WijzigEKPloeg(ByVal oEKPloeg As clsEKploeg)
-        Dim oTabel As DataTable
         ' Placeholders are bound by position: the new Naam first, then the id of the row.
         Dim sSql As String = "UPDATE EKPloeg SET Naam=? WHERE EKPloegId=?"
         Dim oNaam As New OleDbParameter("Naam", oEKPloeg.Ploegnaam)
         Dim oEKPloegId As New OleDbParameter("EKPloegId", oEKPloeg.EKPloegId)
 
-        oTabel = clsDatabase.GetDT(sSql, oNaam, oEKPloegId)
+        clsDatabase.GetDT(sSql, oNaam, oEKPloegId)
     End Sub
 End Class
 
@@ -198,16 +196,13 @@ Public Class clsMCTPloegDA
     End Function
 
     Public Shared Sub VerwijderMCTPloeg(ByVal sDeelnemerId As String)
-        Dim oTabel As DataTable
-
         ' Deletes every MCTPloeg row of this participant, not a single team.
         Dim sSql As String = "DELETE * FROM MCTPloeg WHERE DeelnemerId=?"
         Dim oDeelnemerId As New OleDbParameter("DeelnemerId", sDeelnemerId)
 
-        oTabel = clsDatabase.GetDT(sSql, oDeelnemerId)
+        clsDatabase.GetDT(sSql, oDeelnemerId)
     End Sub
     Public Shared Sub VoegMCTPloegToe(ByVal oMCTPloeg As clsMCTPloeg)
-        Dim oTabel As DataTable
         ' OLE DB binds each ? by position and ignores parameter names. The arguments to GetDT must
         ' therefore stay in this column order: Naam, PloegOpstellingId, DeelnemerId,
         ' VanafSpeeldagId, AantalTransfers.
@@ -218,7 +213,7 @@ Public Class clsMCTPloegDA
         Dim oVanafSpeeldag As New OleDbParameter("VanafSpeeldagId", oMCTPloeg.MCTPlgVanafSpeeldag)
         Dim oAantalTransfers As New OleDbParameter("AantalTransfers", oMCTPloeg.MCTPlgAantalTransfers)
 
-        oTabel = clsDatabase.GetDT(sSql, oNaam, oPloegOpstellingId, oDeelnemerId, oVanafSpeeldag, oAantalTransfers)
+        clsDatabase.GetDT(sSql, oNaam, oPloegOpstellingId, oDeelnemerId, oVanafSpeeldag, oAantalTransfers)
     End Sub
 
     Public Shared Function GetLaatstePloegId() As String
@@ -261,7 +256,6 @@ Public Class clsMCTPloegspelerDA
     End Function
 
     Public Shared Sub VoegMCTPloegspelerToe(ByVal oMCTPloegspeler As clsMCTPloegspeler)
-        Dim oTabel As DataTable
         ' Placeholders are bound by position, so the four parameters must keep this column order.
         Dim sSql As String = "INSERT INTO MCTPloegSpeler(MCTPloegId,SpelerId,VanafSpeeldagId,TotSpeeldagId) Values (?,?,?,?)"
         Dim oMCTPloegId As New OleDbParameter("MCTPloegId", oMCTPloegspeler.MCTPloegId)
@@ -269,7 +263,7 @@ Public Class clsMCTPloegspelerDA
         Dim oMCTPVanafSpeeldag As New OleDbParameter("VanafSpeeldagId", oMCTPloegspeler.Vanafspeeldag)
         Dim oMCTPTotSpeeldag As New OleDbParameter("TotSpeeldagId", oMCTPloegspeler.Totspeeldag)
 
-        oTabel = clsDatabase.GetDT(sSql, oMCTPloegId, oMCTPSpelerId, oMCTPVanafSpeeldag, oMCTPTotSpeeldag)
+        clsDatabase.GetDT(sSql, oMCTPloegId, oMCTPSpelerId, oMCTPVanafSpeeldag, oMCTPTotSpeeldag)
     End Sub
 End Class
 
